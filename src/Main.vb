@@ -178,6 +178,10 @@ Public Class Main
     Private bFormDragging As Boolean = False
     Private oPointClicked As Point
 
+    Private Sub topPanel_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        bFormDragging = True
+        oPointClicked = New Point(e.X, e.Y)
+    End Sub
     Private Sub topPanel_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles topPanel.MouseUp
         bFormDragging = False
     End Sub

@@ -8,12 +8,12 @@ Public NotInheritable Class SplashScreen1
     '始终位于窗体中央
     Private Sub SplashScreen1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The database is copied only when missing, so an existing copy is never overwritten.
-        If Not System.IO.File.Exists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\quaneno\WordPool.db") = True Then
-            If Not System.IO.Directory.Exists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\quaneno") = True Then
-                System.IO.Directory.CreateDirectory(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\quaneno")
+        If Not System.IO.File.Exists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "/quaneno/WordPool.db") = True Then
+            If Not System.IO.Directory.Exists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "/quaneno") = True Then
+                System.IO.Directory.CreateDirectory(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "/quaneno")
             End If
             Dim Buf() As Byte = My.Resources.WordPool '读取系统资源"WordPool"
-            Dim Stream As Stream = File.Create(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\quaneno\WordPool.db") '创建WordPool文件
+            Dim Stream As Stream = File.Create(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "/quaneno/WordPool.db") '创建WordPool文件
             Stream.Write(Buf, 0, Buf.Length) '写入WordPool数据到刚刚创建的文件里面
             Stream.Close() '关闭WordPool文件流
         End If
@@ -29,8 +29,8 @@ Public NotInheritable Class SplashScreen1
         Try
             ' A matching code in the file wins and the registry is never read; any read error is
             ' swallowed and falls through to the registry check.
-            If File.Exists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\\wordreg.ini") = True Then
-                str2 = File.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\\wordreg.ini")
+            If File.Exists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "/wordreg.ini") = True Then
+                str2 = File.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "/wordreg.ini")
                 If str1 = str2 Then
                     Main.Show()
                     Main.LinkLabel_zhuce.Hide()

@@ -282,10 +282,10 @@ Public Class UserControl_WordTest
                     ' This exact text is what PictureBox3_Click and PictureBox5_Click test to
                     ' count a correct answer, so the strings must stay identical.
                     Label_show.Text = "恭喜您，答对了！"
-                    My.Computer.Audio.Play("voice\right.wav")
+                    My.Computer.Audio.Play("voice/right.wav")
                     Label_show.ForeColor = Color.Red
                 Else
-                    My.Computer.Audio.Play("voice\wrong.wav")
+                    My.Computer.Audio.Play("voice/wrong.wav")
                     If CheckBox_showatonce.CheckState = CheckState.Checked Then
                         Label_show.Text = "很遗憾，答错了!正确答案是：" & Label_answer.Text
                     Else
@@ -309,11 +309,11 @@ Public Class UserControl_WordTest
         Try
             If testStatus = True Then
                 If Label_B.Text.Replace("B:", "") = Label_answer.Text Then
-                    My.Computer.Audio.Play("voice\right.wav")
+                    My.Computer.Audio.Play("voice/right.wav")
                     Label_show.Text = "恭喜您，答对了！"
                     Label_show.ForeColor = Color.Red
                 Else
-                    My.Computer.Audio.Play("voice\wrong.wav")
+                    My.Computer.Audio.Play("voice/wrong.wav")
                     If CheckBox_showatonce.CheckState = CheckState.Checked Then
                         Label_show.Text = "很遗憾，答错了!正确答案是：" & Label_answer.Text
                     Else
@@ -335,11 +335,11 @@ Public Class UserControl_WordTest
         Try
             If testStatus = True Then
                 If Label_C.Text.Replace("C:", "") = Label_answer.Text Then
-                    My.Computer.Audio.Play("voice\right.wav")
+                    My.Computer.Audio.Play("voice/right.wav")
                     Label_show.Text = "恭喜您，答对了！"
                     Label_show.ForeColor = Color.Red
                 Else
-                    My.Computer.Audio.Play("voice\wrong.wav")
+                    My.Computer.Audio.Play("voice/wrong.wav")
                     If CheckBox_showatonce.CheckState = CheckState.Checked Then
                         Label_show.Text = "很遗憾，答错了!正确答案是：" & Label_answer.Text
                     Else
@@ -361,11 +361,11 @@ Public Class UserControl_WordTest
         Try
             If testStatus = True Then
                 If Label_D.Text.Replace("D:", "") = Label_answer.Text Then
-                    My.Computer.Audio.Play("voice\right.wav")
+                    My.Computer.Audio.Play("voice/right.wav")
                     Label_show.Text = "恭喜您，答对了！"
                     Label_show.ForeColor = Color.Red
                 Else
-                    My.Computer.Audio.Play("voice\wrong.wav")
+                    My.Computer.Audio.Play("voice/wrong.wav")
                     If CheckBox_showatonce.CheckState = CheckState.Checked Then
                         Label_show.Text = "很遗憾，答错了!正确答案是：" & Label_answer.Text
                     Else
@@ -523,11 +523,11 @@ Public Class UserControl_WordTest
             ' The typed answer is trimmed but otherwise must match the stored English exactly,
             ' including letter case.
             If TextBox1.Text.Trim() = Label_answer.Text Then
-                My.Computer.Audio.Play("voice\right.wav")
+                My.Computer.Audio.Play("voice/right.wav")
                 Label_show.Text = "恭喜您，答对了！"
                 Label_show.ForeColor = Color.Red
             Else
-                My.Computer.Audio.Play("voice\wrong.wav")
+                My.Computer.Audio.Play("voice/wrong.wav")
                 If CheckBox_showatonce.CheckState = CheckState.Checked Then
                     Label_show.Text = "很遗憾，答错了!正确答案是：" & Label_answer.Text
                 Else
