@@ -415,10 +415,10 @@ Public Class UserControl_NewWord
             ' Rows above 1 are read through SelectionChanged after moving up. At row 0 nothing
             ' happens.
             If DataGridView1.SelectedRows(0).Index > 1 Then
-                DataGridView1.Rows(DataGridView1.SelectedRows(0).Index - 1).Selected = True
+                DataGridView1.CurrentCell = DataGridView1.Rows(DataGridView1.SelectedRows(0).Index - 1).Cells(0)
             ElseIf DataGridView1.SelectedRows(0).Index = 1 Then
                 ' The move onto row 0 is ignored by SelectionChanged, so the word is read here.
-                DataGridView1.Rows(DataGridView1.SelectedRows(0).Index - 1).Selected = True
+                DataGridView1.CurrentCell = DataGridView1.Rows(DataGridView1.SelectedRows(0).Index - 1).Cells(0)
                 readCurrentWord()
                 DataGridView1.FirstDisplayedScrollingRowIndex = DataGridView1.SelectedRows(0).Index
             Else

@@ -401,13 +401,13 @@ Public Class UserControl_SystemLearn
         ' Rows above 1 are read through SelectionChanged after the selection moves. At row 0
         ' nothing happens.
         If DataGridView1.SelectedRows(0).Index > 1 Then
-            DataGridView1.Rows(DataGridView1.SelectedRows(0).Index - 1).Selected = True
+            DataGridView1.CurrentCell = DataGridView1.Rows(DataGridView1.SelectedRows(0).Index - 1).Cells(0)
             DataGridView1.FirstDisplayedScrollingRowIndex = DataGridView1.SelectedRows(0).Index
 
         ElseIf DataGridView1.SelectedRows(0).Index = 1 Then
             ' Moving onto row 0 raises no read in SelectionChanged, so the word is read here
             ' directly.
-            DataGridView1.Rows(DataGridView1.SelectedRows(0).Index - 1).Selected = True
+            DataGridView1.CurrentCell = DataGridView1.Rows(DataGridView1.SelectedRows(0).Index - 1).Cells(0)
             readCurrentWord()
             DataGridView1.FirstDisplayedScrollingRowIndex = DataGridView1.SelectedRows(0).Index
         End If

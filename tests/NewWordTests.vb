@@ -1,0 +1,44 @@
+Imports DataBaseClassLibrary
+Imports quaneno
+
+''' <summary>Job 5: 生词本.</summary>
+Public Class NewWordTests
+    Implements IDisposable
+
+    Public Sub New()
+        Fresh()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Fresh()
+    End Sub
+
+    <Fact>
+    Public Sub ListsOnlyNewWordsAndRemovingOneSetsLevelZero()
+        For Each word As String In {"cat", "dog", "school"}
+            Oledbhelper.ExeCUD("update WordPool set [level]='1' where english=?", word)
+        Next
+        Dim newWord = Host(Of UserControl_NewWord)()
+        Assert.Equal({"小学英语", "初中英语"}, newWord.ComboBox_bigclass.Items.Cast(Of String)())
+        Assert.Equal({"cat", "dog"}, GridColumn(newWord.DataGridView1, "english"))
+
+        Raise(newWord.PictureBox3, "OnClick")
+        Assert.Equal("0", Level("cat"))
+        Assert.Equal({"dog"}, GridColumn(newWord.DataGridView1, "english"))
+        newWord.删去选中的生词ToolStripMenuItem.PerformClick()
+        Assert.Equal("0", Level("dog"))
+        Assert.Empty(GridColumn(newWord.DataGridView1, "english"))
+        Assert.Equal("1", Level("school"))
+        newWord.FindForm().Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub AnEmptyListAnswersItsMessage()
+        Dim newWord = Host(Of UserControl_NewWord)()
+        Assert.Empty(newWord.ComboBox_bigclass.Items)
+        Assert.Equal("列表中无内容，请先查询数据到列表中", MessageOf(Sub() Raise(newWord.PictureBox1, "OnClick")).Split("|"c).First(Function(s) s IsNot Nothing AndAlso s.StartsWith("列表")))
+        Assert.False(newWord.Timer_readall.Enabled)
+        newWord.FindForm().Dispose()
+    End Sub
+
+End Class
