@@ -50,7 +50,7 @@ Public Class MainTests
         Raise(main.PictureBox6, "OnClick")
 
         Assert.True(Forms.HelpWeb.Visible)
-        Assert.Contains("单词测试", Forms.HelpWeb.TextBox1.Text)
+        Assert.Contains("单词测试", Forms.HelpWeb.Label1.Text)
         Assert.True(main.Panel2.Visible)
         AssertShows(main.PictureBox2.ErrorImage, main.PictureBox2)
     End Sub
