@@ -2,17 +2,9 @@ Imports Microsoft.Win32
 
 ''' <summary>Job 1 and 2: the start, the licence check and registration.</summary>
 Public Class LicenceTests
-    Implements IDisposable
+    Inherits FreshTest
 
     Private Const PassKey As String = "HKEY_CURRENT_USER\ComputerSystemWordKey\Shells\pass"
-
-    Public Sub New()
-        Fresh()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Fresh()
-    End Sub
 
     <Fact>
     Public Sub SplashCopiesTheDatabaseThenOffersRegistrationAndTrial()

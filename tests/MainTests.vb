@@ -1,14 +1,9 @@
 ''' <summary>Job 3 and 9: the main window, its tabs, drag, menu, AboutBox and HelpWeb.</summary>
 Public Class MainTests
-    Implements IDisposable
+    Inherits FreshTest
 
     Public Sub New()
-        Fresh()
         Forms.Main.Show()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Fresh()
     End Sub
 
     <Fact>

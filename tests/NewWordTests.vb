@@ -3,15 +3,7 @@ Imports quaneno
 
 ''' <summary>Job 5: 生词本.</summary>
 Public Class NewWordTests
-    Implements IDisposable
-
-    Public Sub New()
-        Fresh()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Fresh()
-    End Sub
+    Inherits FreshTest
 
     <Fact>
     Public Sub ListsOnlyNewWordsAndRemovingOneSetsLevelZero()
@@ -29,7 +21,6 @@ Public Class NewWordTests
         Assert.Equal("0", Level("dog"))
         Assert.Empty(GridColumn(newWord.DataGridView1, "english"))
         Assert.Equal("1", Level("school"))
-        newWord.FindForm().Dispose()
     End Sub
 
     <Fact>
@@ -38,7 +29,6 @@ Public Class NewWordTests
         Assert.Empty(newWord.ComboBox_bigclass.Items)
         Assert.Equal("列表中无内容，请先查询数据到列表中", MessageOf(Sub() Raise(newWord.PictureBox1, "OnClick")).Split("|"c).First(Function(s) s IsNot Nothing AndAlso s.StartsWith("列表")))
         Assert.False(newWord.Timer_readall.Enabled)
-        newWord.FindForm().Dispose()
     End Sub
 
 End Class

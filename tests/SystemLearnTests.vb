@@ -3,17 +3,12 @@ Imports quaneno
 
 ''' <summary>Job 4: 系统学习.</summary>
 Public Class SystemLearnTests
-    Implements IDisposable
+    Inherits FreshTest
 
     Private ReadOnly learn As UserControl_SystemLearn
 
     Public Sub New()
-        Fresh()
         learn = Host(Of UserControl_SystemLearn)()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Fresh()
     End Sub
 
     Private Sub ChooseUnit(ByVal course As Integer, ByVal unit As Integer)

@@ -30,6 +30,9 @@ Friend Module TestSupport
         For Each formName As String In {"Main", "Dialog1", "zhuce", "AboutBox", "HelpWeb", "showScore", "SplashScreen1"}
             Forms.GetType().GetProperty(formName).SetValue(Forms, Nothing)
         Next
+        For Each leftOver As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            leftOver.Dispose()
+        Next
         Registry.CurrentUser.DeleteSubKeyTree("ComputerSystemWordKey", False)
         If Directory.Exists(DataFolder) Then Directory.Delete(DataFolder, True)
         Directory.CreateDirectory(DataFolder)
@@ -138,3 +141,16 @@ Friend Module TestSupport
     End Function
 
 End Module
+
+''' <summary>A test class whose every test starts fresh and leaves nothing open behind it.</summary>
+Public MustInherit Class FreshTest
+    Implements IDisposable
+
+    Protected Sub New()
+        Fresh()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Fresh()
+    End Sub
+End Class

@@ -3,15 +3,7 @@ Imports quaneno
 
 ''' <summary>Job 7 and 8: 单词管理 and 语音朗读.</summary>
 Public Class WordManageTests
-    Implements IDisposable
-
-    Public Sub New()
-        Fresh()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Fresh()
-    End Sub
+    Inherits FreshTest
 
     Private Function WordCount() As Integer
         Return CInt(Oledbhelper.ExeOnlyOne("select count(*) from WordPool"))

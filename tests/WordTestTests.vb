@@ -2,18 +2,13 @@ Imports quaneno
 
 ''' <summary>Job 6: 单词测试.</summary>
 Public Class WordTestTests
-    Implements IDisposable
+    Inherits FreshTest
 
     Private ReadOnly test As UserControl_WordTest
 
     Public Sub New()
-        Fresh()
         test = Host(Of UserControl_WordTest)()
         test.CheckBox_autonext.Checked = False
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Fresh()
     End Sub
 
     ''' <summary>小学英语 / 三年级 / 第一单元: apple, banana, orange, pear, grape.</summary>
