@@ -35,7 +35,7 @@ End Class
 
 Public Class OleDbCommand
     Private ReadOnly commandText As String
-    Private ReadOnly connection As OleDbConnection
+    Friend ReadOnly Connection As OleDbConnection
 
     Public ReadOnly Property Parameters As New OleDbParameterCollection
 
@@ -53,7 +53,7 @@ Public Class OleDbCommand
     End Function
 
     Friend Function ToSqlite() As SqliteCommand
-        Dim command As New SqliteCommand(JetSql.Translate(commandText), connection.Sqlite)
+        Dim command As New SqliteCommand(JetSql.Translate(commandText), Connection.Sqlite)
         ' OleDb parameters are positional (?), whatever their names.
         For Each value As Object In Parameters.Values
             command.Parameters.Add(New SqliteParameter() With {.Value = value})
@@ -72,15 +72,14 @@ End Class
 
 Public Class OleDbDataAdapter
     Private ReadOnly selectCommand As OleDbCommand
-    Private ReadOnly connection As OleDbConnection
 
     Public Sub New(ByVal selectCommandText As String, ByVal selectConnection As OleDbConnection)
         selectCommand = New OleDbCommand(selectCommandText, selectConnection)
-        connection = selectConnection
     End Sub
 
     ''' <summary>Opens a closed connection for the query and closes it again, as a data adapter does.</summary>
     Public Function Fill(ByVal dataTable As DataTable) As Integer
+        Dim connection As OleDbConnection = selectCommand.Connection
         Dim wasClosed As Boolean = connection.Sqlite.State = ConnectionState.Closed
         If wasClosed Then connection.Open()
         Try
