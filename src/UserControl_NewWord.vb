@@ -414,11 +414,14 @@ Public Class UserControl_NewWord
             End If
             ' Rows above 1 are read through SelectionChanged after moving up. At row 0 nothing
             ' happens.
+            Dim i As Integer = DataGridView1.SelectedRows(0).Index
             If DataGridView1.SelectedRows(0).Index > 1 Then
-                DataGridView1.CurrentCell = DataGridView1.Rows(DataGridView1.SelectedRows(0).Index - 1).Cells(0)
+                DataGridView1.ClearSelection()
+                DataGridView1.Rows(i - 1).Selected = True
             ElseIf DataGridView1.SelectedRows(0).Index = 1 Then
                 ' The move onto row 0 is ignored by SelectionChanged, so the word is read here.
-                DataGridView1.CurrentCell = DataGridView1.Rows(DataGridView1.SelectedRows(0).Index - 1).Cells(0)
+                DataGridView1.ClearSelection()
+                DataGridView1.Rows(i - 1).Selected = True
                 readCurrentWord()
                 DataGridView1.FirstDisplayedScrollingRowIndex = DataGridView1.SelectedRows(0).Index
             Else
@@ -449,8 +452,10 @@ Public Class UserControl_NewWord
             End If
             ' Advancing is also the automatic-reading step. Reaching the last row ends the
             ' sequence and resets both buttons.
+            Dim i As Integer = DataGridView1.SelectedRows(0).Index
             If DataGridView1.SelectedRows(0).Index < (DataGridView1.Rows.Count - 1) Then
-                DataGridView1.Rows(DataGridView1.SelectedRows(0).Index + 1).Selected = True
+                DataGridView1.ClearSelection()
+                DataGridView1.Rows(i + 1).Selected = True
                 DataGridView1.FirstDisplayedScrollingRowIndex = DataGridView1.SelectedRows(0).Index
             Else
                 mystatic = "1"

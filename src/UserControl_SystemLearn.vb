@@ -380,8 +380,10 @@ Public Class UserControl_SystemLearn
 
     Private Sub PictureBox6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox6.Click
         ' On the last row, automatic reading stops and both buttons return to the idle state.
+        Dim i As Integer = DataGridView1.SelectedRows(0).Index
         If DataGridView1.SelectedRows(0).Index < DataGridView1.Rows.Count - 1 Then
-            DataGridView1.Rows(DataGridView1.SelectedRows(0).Index + 1).Selected = True
+            DataGridView1.ClearSelection()
+            DataGridView1.Rows(i + 1).Selected = True
             ' Scrolls so the newly selected row is the top visible row.
             DataGridView1.FirstDisplayedScrollingRowIndex = DataGridView1.SelectedRows(0).Index
         Else
@@ -400,14 +402,17 @@ Public Class UserControl_SystemLearn
     Private Sub PictureBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox4.Click
         ' Rows above 1 are read through SelectionChanged after the selection moves. At row 0
         ' nothing happens.
+        Dim i As Integer = DataGridView1.SelectedRows(0).Index
         If DataGridView1.SelectedRows(0).Index > 1 Then
-            DataGridView1.CurrentCell = DataGridView1.Rows(DataGridView1.SelectedRows(0).Index - 1).Cells(0)
+            DataGridView1.ClearSelection()
+            DataGridView1.Rows(i - 1).Selected = True
             DataGridView1.FirstDisplayedScrollingRowIndex = DataGridView1.SelectedRows(0).Index
 
         ElseIf DataGridView1.SelectedRows(0).Index = 1 Then
             ' Moving onto row 0 raises no read in SelectionChanged, so the word is read here
             ' directly.
-            DataGridView1.CurrentCell = DataGridView1.Rows(DataGridView1.SelectedRows(0).Index - 1).Cells(0)
+            DataGridView1.ClearSelection()
+            DataGridView1.Rows(i - 1).Selected = True
             readCurrentWord()
             DataGridView1.FirstDisplayedScrollingRowIndex = DataGridView1.SelectedRows(0).Index
         End If

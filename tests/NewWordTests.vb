@@ -6,20 +6,26 @@ Public Class NewWordTests
     Inherits FreshTest
 
     <Fact>
-    Public Sub ListsOnlyNewWordsAndRemovingOneSetsLevelZero()
-        For Each word As String In {"cat", "dog", "school"}
+    Public Sub ListsOnlyNewWordsStepsThroughThemAndRemovingOneSetsLevelZero()
+        For Each word As String In {"cat", "dog", "bird", "fish", "school"}
             Oledbhelper.ExeCUD("update WordPool set [level]='1' where english=?", word)
         Next
         Dim newWord = Host(Of UserControl_NewWord)()
         Assert.Equal({"小学英语", "初中英语"}, newWord.ComboBox_bigclass.Items.Cast(Of String)())
-        Assert.Equal({"cat", "dog"}, GridColumn(newWord.DataGridView1, "english"))
+        Assert.Equal({"cat", "dog", "bird", "fish"}, GridColumn(newWord.DataGridView1, "english"))
+
+        ' Each move leaves one row selected and speaks the word shown, once.
+        Dim said = SpokenOnNextNextPrevious(newWord.DataGridView1, newWord.PictureBox6, newWord.PictureBox4, newWord.BackgroundWorker_read, newWord.BackgroundWorker_read1)
+        Assert.Equal(1, newWord.DataGridView1.SelectedRows.Count)
+        Assert.Equal("bird", newWord.Label_en.Text)
+        Assert.EndsWith("]: bird", Assert.Single(said))
 
         Raise(newWord.PictureBox3, "OnClick")
-        Assert.Equal("0", Level("cat"))
-        Assert.Equal({"dog"}, GridColumn(newWord.DataGridView1, "english"))
+        Assert.Equal("0", Level("bird"))
+        Assert.Equal({"cat", "dog", "fish"}, GridColumn(newWord.DataGridView1, "english"))
         newWord.删去选中的生词ToolStripMenuItem.PerformClick()
-        Assert.Equal("0", Level("dog"))
-        Assert.Empty(GridColumn(newWord.DataGridView1, "english"))
+        Assert.Equal("0", Level("cat"))
+        Assert.Equal({"dog", "fish"}, GridColumn(newWord.DataGridView1, "english"))
         Assert.Equal("1", Level("school"))
     End Sub
 

@@ -50,6 +50,12 @@ Public Class SystemLearnTests
         WaitFor(Function() Not learn.BackgroundWorker_read.IsBusy)
         Raise(learn.PictureBox5, "OnClick")
         Assert.True(WaitFor(Function() Spoken().Split({": apple"}, StringSplitOptions.None).Length = 3))
+
+        ' Each move leaves one row selected and speaks the word shown, once.
+        Dim said = SpokenOnNextNextPrevious(learn.DataGridView1, learn.PictureBox6, learn.PictureBox4, learn.BackgroundWorker_read, learn.BackgroundWorker_read1)
+        Assert.Equal(1, learn.DataGridView1.SelectedRows.Count)
+        Assert.Equal("orange", learn.Label_en.Text)
+        Assert.EndsWith("]: orange", Assert.Single(said))
     End Sub
 
     <Fact>

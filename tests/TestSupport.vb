@@ -131,6 +131,23 @@ Friend Module TestSupport
         grid.CurrentCell = grid.Rows(row).Cells(0)
     End Sub
 
+    ''' <summary>
+    ''' From row 1 of grid: next, next, then previous, each once both speech workers are idle;
+    ''' returns the lines spoken on the previous move.
+    ''' </summary>
+    Public Function SpokenOnNextNextPrevious(ByVal grid As DataGridView, ByVal nextBox As PictureBox, ByVal previousBox As PictureBox, ByVal ParamArray workers() As ComponentModel.BackgroundWorker) As String()
+        Dim idle As Func(Of Boolean) = Function() workers.All(Function(w) Not w.IsBusy)
+        Pick(grid, 1)
+        Dim before As Integer = 0
+        For Each move As PictureBox In {nextBox, nextBox, previousBox}
+            WaitFor(idle)
+            before = Spoken().Length
+            Raise(move, "OnClick")
+        Next
+        WaitFor(Function() Spoken().Length > before AndAlso idle())
+        Return Spoken().Substring(before).Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
+    End Function
+
     ''' <summary>Assert.Same for pictures, which xunit would otherwise try to print.</summary>
     Public Sub AssertShows(ByVal image As Image, ByVal box As PictureBox)
         Assert.True(box.Image Is image, box.Name & " shows another picture")
