@@ -254,11 +254,11 @@ Public Class UserControl_WordTest
 
             TextBox1.Text = ""
             '开始生成选项
-            Dim dt = DataBaseClassLibrary.Oledbhelper.ExeAll("(select top 3 english from WordPool where english  ORDER BY rnd(-(id+" & Rnd() & "))) union (select top 1 english from WordPool where english='" & Label_answer.Text.Replace("'", "''") & "')")
+            Dim dt = DataBaseClassLibrary.Oledbhelper.ExeAll("(select top 3 english from WordPool where english<>'" & Label_answer.Text.Replace("'", "''") & "' ORDER BY rnd(-(id+" & Rnd() & "))) union (select top 1 english from WordPool where english='" & Label_answer.Text.Replace("'", "''") & "')")
             ' A short result gets one more draw; if it is still short, the option lookups below
             ' throw into the catch.
             If dt.Rows.Count < 4 Then
-                dt = DataBaseClassLibrary.Oledbhelper.ExeAll("(select top 3 english from WordPool where english  ORDER BY rnd(-(id+" & Rnd() & "))) union (select top 1 english from WordPool where english='" & Label_answer.Text.Replace("'", "''") & "')")
+                dt = DataBaseClassLibrary.Oledbhelper.ExeAll("(select top 3 english from WordPool where english<>'" & Label_answer.Text.Replace("'", "''") & "' ORDER BY rnd(-(id+" & Rnd() & "))) union (select top 1 english from WordPool where english='" & Label_answer.Text.Replace("'", "''") & "')")
             End If
             Label_A.Text = "A:" & dt.Rows(0).Item(0).ToString()
             Label_B.Text = "B:" & dt.Rows(1).Item(0).ToString()

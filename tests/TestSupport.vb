@@ -61,7 +61,8 @@ Friend Module TestSupport
 
     ''' <summary>
     ''' Runs action; each modal window that opens meanwhile (the newest first), once it has stood
-    ''' for a tick, is handed to the next answer and then closed. A failed answer fails the test.
+    ''' for a tick, is handed to the next answer and then closed. A failed answer, or a modal
+    ''' window beyond the answers, fails the test.
     ''' </summary>
     Public Sub WithModals(ByVal action As Action, ByVal ParamArray answers() As Action(Of Form))
         Dim pending As New Queue(Of Action(Of Form))(answers)
@@ -71,12 +72,13 @@ Friend Module TestSupport
         AddHandler timer.Tick,
             Sub()
                 Dim modal As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
-                If modal Is Nothing OrElse pending.Count = 0 Then Exit Sub
+                If modal Is Nothing Then Exit Sub
                 If modal IsNot seen Then
                     seen = modal
                     Exit Sub
                 End If
                 Try
+                    If pending.Count = 0 Then Throw New Exception("Unexpected window: " & MessageText(modal))
                     pending.Dequeue()(modal)
                 Catch ex As Exception
                     failure = If(failure, ex)

@@ -16,7 +16,7 @@ Public Class WordTestTests
         test.ComboBox_midclass.SelectedIndex = 0
         test.ComboBox_smaillclass.SelectedIndex = 0
         test.CheckBox_cixu.Checked = shuffled
-        Raise(test.PictureBox2, "OnClick")
+        WithModals(Sub() Raise(test.PictureBox2, "OnClick"))
     End Sub
 
     Private Function Options() As Label()
@@ -53,6 +53,19 @@ Public Class WordTestTests
         Assert.Single(words, Function(w) w = "apple")
         Assert.False(test.PictureBox2.Visible)
         Assert.True(test.PictureBox5.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub OptionsAreTheAnswerAndThreeOtherWordsEvenFromAPoolOfFour()
+        Dim pool = {"apple", "banana", "orange", "pear"}
+        DataBaseClassLibrary.Oledbhelper.ExeCUD("delete from WordPool where english not in (?,?,?,?)", pool)
+        StartUnit(False)
+        For Each word As String In pool
+            Assert.Equal(word, test.Label_answer.Text)
+            Assert.Equal(pool, Options().Select(Function(l) l.Text.Substring(2)).OrderBy(Function(w) w))
+            Raise(OptionFor(word), "OnClick")
+            If test.PictureBox3.Visible Then WithModals(Sub() Raise(test.PictureBox3, "OnClick"))
+        Next
     End Sub
 
     <Fact>

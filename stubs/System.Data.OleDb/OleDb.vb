@@ -98,8 +98,6 @@ End Class
 Friend Module JetSql
     ' SELECT TOP n … is SQLite's … LIMIT n.
     Private ReadOnly top As New Regex("^\s*select\s+top\s+(\d+)\s+(.*)$", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
-    ' A bare column as the whole WHERE condition selects the rows where that column holds a value.
-    Private ReadOnly bareWhere As New Regex("\bwhere\s+(\w+)\s*(?=order\s+by\b|group\s+by\b|$)", RegexOptions.IgnoreCase)
 
     Public Function Translate(ByVal sql As String) As String
         If Not sql.TrimStart().StartsWith("(") Then Return Member(sql)
@@ -131,7 +129,6 @@ Friend Module JetSql
     End Function
 
     Private Function Member(ByVal sql As String) As String
-        sql = bareWhere.Replace(sql, "where ($1 IS NOT NULL AND $1 <> '') ")
         Dim m As Match = top.Match(sql)
         If m.Success Then sql = "select " & m.Groups(2).Value & " LIMIT " & m.Groups(1).Value
         Return sql
