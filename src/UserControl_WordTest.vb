@@ -471,6 +471,9 @@ Public Class UserControl_WordTest
                     PictureBox4.Show()
                 End If
                 Label_show.Hide()
+                ' Moving on cancels a pending auto-next, which would otherwise answer the new question.
+                Timer2.Stop()
+                nextindex = 0
 
                 '展示下一题
                 index = index + 1

@@ -125,6 +125,13 @@ Public Class WordTestTests
         Next
         Assert.Equal("香蕉", test.Label_Title.Text)
         Assert.False(test.Timer2.Enabled)
+
+        ' Moving on by hand before the auto-next comes cancels it: the new question stays unanswered.
+        Raise(OptionFor("banana"), "OnClick")
+        Raise(test.PictureBox3, "OnClick")
+        WaitFor(Function() test.Label_show.Visible, 2)
+        Assert.Equal("橙子", test.Label_Title.Text)
+        Assert.False(test.Label_show.Visible)
     End Sub
 
     <Fact>
