@@ -173,8 +173,10 @@ Public Class UserControl_SystemLearn
                 myVoice.Speak(Label_en.Text)
 
             ElseIf readStyleIndex = 1 Then
+                ' Taken before the English is spoken: the labels may move on to the next word meanwhile.
+                Dim chinese As String = Label_cn.Text
                 myVoice.Speak(Label_en.Text)
-                myVoice.Speak(Label_cn.Text)
+                myVoice.Speak(chinese)
             Else
                 myVoice.Speak(Label_cn.Text)
             End If
@@ -189,8 +191,9 @@ Public Class UserControl_SystemLearn
             If readStyleIndex = 0 Then
                 myVoice.Speak(Label_en.Text)
             ElseIf readStyleIndex = 1 Then
+                Dim chinese As String = Label_cn.Text
                 myVoice.Speak(Label_en.Text)
-                myVoice.Speak(Label_cn.Text)
+                myVoice.Speak(chinese)
             Else
                 myVoice.Speak(Label_cn.Text)
             End If

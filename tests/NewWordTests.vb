@@ -30,6 +30,17 @@ Public Class NewWordTests
     End Sub
 
     <Fact>
+    Public Sub BothLanguagesSpeakTheChineseOfTheWordBeingSpokenWhenMovingOn()
+        For Each word As String In {"cat", "dog"}
+            Oledbhelper.ExeCUD("update WordPool set [level]='1' where english=?", word)
+        Next
+        Dim newWord = Host(Of UserControl_NewWord)()
+        newWord.ComboBox_readStyle.SelectedIndex = 1
+        Dim said = SpokenWhileMovingOn("cat", Sub() Raise(newWord.PictureBox5, "OnClick"), Sub() Raise(newWord.PictureBox6, "OnClick"), newWord.BackgroundWorker_read, newWord.BackgroundWorker_read1)
+        Assert.Contains("]: 猫", said)
+    End Sub
+
+    <Fact>
     Public Sub AnEmptyListAnswersItsMessage()
         Dim newWord = Host(Of UserControl_NewWord)()
         Assert.Empty(newWord.ComboBox_bigclass.Items)

@@ -129,6 +129,15 @@ Public Class SystemLearnTests
     End Sub
 
     <Fact>
+    Public Sub BothLanguagesSpeakEachWordWithItsOwnChineseWhenReadingMovesOnMidWord()
+        ChooseUnit(0, 0)
+        learn.ComboBox_readStyle.SelectedIndex = 1
+        Dim said = SpokenWhileMovingOn("apple", Sub() Raise(learn.PictureBox1, "OnClick"), Sub() Raise(learn.Timer_readall, "OnTick"), learn.BackgroundWorker_read, learn.BackgroundWorker_read1)
+        Raise(learn.PictureBox2, "OnClick")
+        Assert.Contains("]: 苹果", said)
+    End Sub
+
+    <Fact>
     Public Sub CategoriesRefreshOnlyWhileNotReading()
         Oledbhelper.ExeCUD("insert into WordPool (english,chinese,bigclass,midclass,smallclass,[level]) values (?,?,?,?,?,'0')", "sun", "太阳", "高中英语", "高一", "第一单元")
         Raise(learn.PictureBox1, "OnClick")

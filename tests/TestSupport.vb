@@ -150,6 +150,46 @@ Friend Module TestSupport
         Return Spoken().Substring(before).Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
     End Function
 
+    ''' <summary>
+    ''' Runs speak and, while the voice is still speaking heldWord (as a real voice takes its time),
+    ''' runs moveOn; then lets the voice go on and returns what was spoken once the workers are idle.
+    ''' </summary>
+    Public Function SpokenWhileMovingOn(ByVal heldWord As String, ByVal speak As Action, ByVal moveOn As Action, ByVal ParamArray workers() As ComponentModel.BackgroundWorker) As String
+        Dim voice As New HeldVoice(heldWord)
+        spokenText = voice
+        Console.SetOut(voice)
+        Try
+            speak()
+            Assert.True(voice.Speaking.Wait(5000), heldWord & " was not spoken")
+            moveOn()
+        Finally
+            voice.Released.Set()
+        End Try
+        WaitFor(Function() workers.All(Function(w) Not w.IsBusy))
+        Return Spoken()
+    End Function
+
+    ''' <summary>What the speech stand-in prints, held at the first line that speaks word until Released.</summary>
+    Private Class HeldVoice
+        Inherits StringWriter
+
+        Private ReadOnly word As String
+        Public ReadOnly Speaking As New Threading.ManualResetEventSlim()
+        Public ReadOnly Released As New Threading.ManualResetEventSlim()
+
+        Public Sub New(ByVal word As String)
+            Me.word = word
+        End Sub
+
+        Public Overrides Sub WriteLine(ByVal value As String)
+            If value.EndsWith("]: " & word) AndAlso Not Speaking.IsSet Then
+                Speaking.Set()
+                Released.Wait()
+            End If
+            MyBase.WriteLine(value)
+        End Sub
+    End Class
+
     ''' <summary>Assert.Same for pictures, which xunit would otherwise try to print.</summary>
     Public Sub AssertShows(ByVal image As Image, ByVal box As PictureBox)
         Assert.True(box.Image Is image, box.Name & " shows another picture")
