@@ -14,7 +14,7 @@ Public Class UserControl_NewWord
     Dim selectindex = 0
     ''' <summary>
     ''' Counts the extra readings of the current word during automatic reading. It goes back to 0
-    ''' when the sequence moves to the next word.
+    ''' when reading starts and when the sequence moves to the next word.
     ''' </summary>
     Dim timesindex As Integer = 0
     Dim readStyleIndex As Integer = 0
@@ -369,6 +369,7 @@ Public Class UserControl_NewWord
                 Exit Sub
             End If
             PictureBox5_Click(sender, e)
+            timesindex = 0
             Timer_readall.Interval = 1000 * ComboBox_timebtw.Text
             Timer_readall.Start()
             mystatic = "0"

@@ -348,6 +348,7 @@ Public Class UserControl_SystemLearn
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
         Try
             PictureBox5_Click(sender, e)
+            timesindex = 0
             Timer_readall.Interval = 1000 * ComboBox_timebtw.Text
             Timer_readall.Start()
             ' "0" means reading is in progress. PictureBox2_Click and the end of the list set it
