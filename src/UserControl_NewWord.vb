@@ -22,7 +22,7 @@ Public Class UserControl_NewWord
     ''' Step counter for the fade-in of the "removed" label, from 0 to 5.
     ''' </summary>
     Dim index As Integer = 0
-    Private Sub UserControl_SystemLearn_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub UserControl_NewWord_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
             ' MAX(id) per group returns one row per category, so each category is listed once.
             ' level='1' marks words still on the new-word list; removal sets it to '0'.

@@ -10,7 +10,7 @@ Public Class UserControl_WordTest
     Dim readStyleIndex As Integer = 0    '阅读方式：  0：表示默认；1：表示阅读答案 
     Dim nextindex As Integer = 0
 
-    Private Sub UserControl_SystemLearn_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub UserControl_WordTest_Load(sender As Object, e As EventArgs) Handles Me.Load
         Try
 
             ' Taking MAX(id) per group gives one row per distinct category, so each name appears
