@@ -254,7 +254,7 @@ Public Class UserControl_SystemLearn
             ' Cells(2) is the hidden id column. Level '1' marks the word for review, as
             ' PictureBox3_Click also does.
             Dim str As String = "update WordPool set [level] = '1' where id=" + DataGridView1.SelectedRows(0).Cells(2).Value.ToString
-            Dim res As Integer = Oledbhelper.ExeCUD(str)
+            Oledbhelper.ExeCUD(str)
             Timer_show.Start()
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -375,7 +375,7 @@ Public Class UserControl_SystemLearn
     Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox3.Click
         Try
             Dim str As String = "update WordPool set [level] = '1' where id=" + DataGridView1.SelectedRows(0).Cells(2).Value.ToString
-            Dim res As Integer = Oledbhelper.ExeCUD(str)
+            Oledbhelper.ExeCUD(str)
             Timer_show.Start()
         Catch ex As Exception
             MsgBox(ex.Message)

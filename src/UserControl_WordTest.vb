@@ -21,8 +21,8 @@ Public Class UserControl_WordTest
             For i As Integer = 0 To dt.Rows.Count - 1
                 ComboBox_bigclass.Items.Add(dt.Rows(i).Item(0).ToString())
             Next
-            For Each b As Object In myVoice.GetVoices
-                ComboBox_lan.Items.Add((b).GetDescription)
+            For Each Voice As Object In myVoice.GetVoices
+                ComboBox_lan.Items.Add(Voice.GetDescription)
             Next
             ' Setting these indexes fires their SelectedIndexChanged handlers, which fill the
             ' course list and set up the test layout and prompt mode.
@@ -214,7 +214,7 @@ Public Class UserControl_WordTest
     End Sub
 
     Private Sub PictureBox3_MouseLeave(sender As Object, e As EventArgs) Handles PictureBox3.MouseLeave
-        PictureBox3.Image = PictureBox3.InitialImage()
+        PictureBox3.Image = PictureBox3.InitialImage
     End Sub
 
     Private Sub PictureBox5_MouseHover(sender As Object, e As EventArgs) Handles PictureBox5.MouseHover
@@ -222,7 +222,7 @@ Public Class UserControl_WordTest
     End Sub
 
     Private Sub PictureBox5_MouseLeave(sender As Object, e As EventArgs) Handles PictureBox5.MouseLeave
-        PictureBox5.Image = PictureBox5.InitialImage()
+        PictureBox5.Image = PictureBox5.InitialImage
     End Sub
 
     Private Sub PictureBox2_MouseHover(sender As Object, e As EventArgs) Handles PictureBox2.MouseHover
@@ -230,7 +230,7 @@ Public Class UserControl_WordTest
     End Sub
 
     Private Sub PictureBox2_MouseLeave(sender As Object, e As EventArgs) Handles PictureBox2.MouseLeave
-        PictureBox2.Image = PictureBox2.InitialImage()
+        PictureBox2.Image = PictureBox2.InitialImage
     End Sub
 
     '展示测试界面
@@ -450,7 +450,7 @@ Public Class UserControl_WordTest
     End Sub
 
     Private Sub PictureBox1_MouseLeave(sender As Object, e As EventArgs) Handles PictureBox1.MouseLeave
-        PictureBox1.Image = PictureBox1.InitialImage()
+        PictureBox1.Image = PictureBox1.InitialImage
     End Sub
 
     '下一题按钮
@@ -552,8 +552,7 @@ Public Class UserControl_WordTest
         Try
             '询问是否确认提交
             If index < mydatatable.Rows.Count - 1 Then
-                Dim re As New DialogResult
-                re = MessageBox.Show("测试尚未结束，是否直接提交测试结果？", "友情提示！", MessageBoxButtons.OKCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
+                Dim re As DialogResult = MessageBox.Show("测试尚未结束，是否直接提交测试结果？", "友情提示！", MessageBoxButtons.OKCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 Select Case re
                     Case Windows.Forms.DialogResult.Cancel
                         Exit Sub
