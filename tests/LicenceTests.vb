@@ -1,6 +1,6 @@
 Imports Microsoft.Win32
 
-''' <summary>Job 1 and 2: the start, the licence check and registration.</summary>
+''' <summary>The start, the licence check and registration.</summary>
 Public Class LicenceTests
     Inherits FreshTest
 

@@ -1,4 +1,4 @@
-''' <summary>Job 3 and 9: the main window, its tabs, drag, menu, AboutBox and HelpWeb.</summary>
+''' <summary>The main window, its tabs, drag, menu, AboutBox and HelpWeb.</summary>
 Public Class MainTests
     Inherits FreshTest
 

@@ -1,7 +1,7 @@
 Imports DataBaseClassLibrary
 Imports quaneno
 
-''' <summary>Job 5: 生词本.</summary>
+''' <summary>生词本.</summary>
 Public Class NewWordTests
     Inherits FreshTest
 

@@ -1,7 +1,7 @@
 Imports DataBaseClassLibrary
 Imports quaneno
 
-''' <summary>Job 4: 系统学习.</summary>
+''' <summary>系统学习.</summary>
 Public Class SystemLearnTests
     Inherits FreshTest
 

@@ -1,7 +1,7 @@
 Imports DataBaseClassLibrary
 Imports quaneno
 
-''' <summary>Job 7 and 8: 单词管理 and 语音朗读.</summary>
+''' <summary>单词管理 and 语音朗读.</summary>
 Public Class WordManageTests
     Inherits FreshTest
 

@@ -1,6 +1,6 @@
 Imports quaneno
 
-''' <summary>Job 6: 单词测试.</summary>
+''' <summary>单词测试.</summary>
 Public Class WordTestTests
     Inherits FreshTest
 
